@@ -10,6 +10,8 @@ Public Class FrmMasterData
     Dim Columnbox4 As New DataGridViewComboBoxColumn
 
     Public Sub settingbrg()
+        ' A removed column still points at its old grid, so each setting builds new combo columns.
+        ColumnBox = New DataGridViewComboBoxColumn : Columnbox2 = New DataGridViewComboBoxColumn : Columnbox3 = New DataGridViewComboBoxColumn : Columnbox4 = New DataGridViewComboBoxColumn
         With dg
             .Columns(0).HeaderText = "Kode Barang"
             .Columns(1).HeaderText = "Barcode"
@@ -45,8 +47,6 @@ Public Class FrmMasterData
 
             With ColumnBox
                 .Name = "kdst"
-                ' The same column objects are reused on every refresh, so old items are cleared
-                ' before refilling.
                 .Items.Clear()
                 .DisplayIndex = 3
                 ' Binds the combo to the same field as the hidden column 3, so it shows and edits
@@ -156,6 +156,8 @@ Public Class FrmMasterData
         End With
     End Sub
     Public Sub settingpgwi()
+        ' A removed column still points at its old grid, so each setting builds new combo columns.
+        ColumnBox = New DataGridViewComboBoxColumn : Columnbox2 = New DataGridViewComboBoxColumn : Columnbox3 = New DataGridViewComboBoxColumn
         With dg
             .Columns(0).HeaderText = "No KTP"
             .Columns(1).HeaderText = "Nama"
@@ -398,6 +400,8 @@ Public Class FrmMasterData
     Sub bru()
         ''' jika masih belum ada data
         If dg.RowCount = 0 Then
+            ' The combo columns outlive the unbinding, so the columns are built anew.
+            dg.Columns.Clear()
             ''' menentukan jumlah kolom 
             If TextBox2.Text = "brg" Then
                 ' Column counts must match the table's column count, because Button7 inserts with
@@ -462,10 +466,13 @@ Public Class FrmMasterData
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If MsgBox("Apakah anda yakin ingin menghapus ini?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Notification") = MsgBoxResult.Yes Then
-            ' Only the grid row is removed here. In bound mode the removal passes to the bound
-            ' table and reaches the database through Simpan; in mode "1" the new row is simply
-            ' dropped.
-            dg.Rows.RemoveAt(dg.CurrentRow.Index)
+            ' In bound mode the row is deleted from the bound table, which takes it from the grid
+            ' and reaches the database through Simpan; in mode "1" the new row is simply dropped.
+            If TextBox3.Text = "2" Then
+                dg.CurrentRow.DataBoundItem.Delete()
+            Else
+                dg.Rows.RemoveAt(dg.CurrentRow.Index)
+            End If
         End If
     End Sub
     Dim sxs2 As String
@@ -569,6 +576,8 @@ Public Class FrmMasterData
                 If TextBox3.Text = "1" Then
                     ''' konfigurasi  kolom
                     Do While i <= (dg.RowCount - 1)
+                        ' Columns past the sixth are set again for each table, so none stays from another one.
+                        a7 = "" : a8 = "" : a9 = "" : a10 = "" : a11 = "" : a12 = ""
                         a1 = check_data(0, i)
                         a2 = check_data(1, i)
                         a3 = check_data(2, i)
@@ -592,6 +601,8 @@ Public Class FrmMasterData
                     ' In mode "2" the changes held in the bound table are written through da, but
                     ' only while the main form's CheckBox1 is checked.
                     If FrmMenuUtama.CheckBox1.Checked = True Then
+                        ' The row being edited reaches the bound table only when its edit ends.
+                        dg.EndEdit() : BindingContext(bnd.DataSource).EndCurrentEdit()
                         da.Update(bnd.DataSource)
                     Else
                         MsgBox("Tidak mendapatkan akses!", MsgBoxStyle.Critical, "Notification")
@@ -612,9 +623,8 @@ Public Class FrmMasterData
     End Sub
     Private Sub dg_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellClick
         If dg.RowCount <> 0 Then
-            ' Button5's text is the mode flag, where "Lock Mode" means editing is on. The first
-            ' row never enables Hapus.
-            If Button5.Text = "Lock Mode" And dg.CurrentRow.Index > 0 Then
+            ' Button5's text is the mode flag, where "Lock Mode" means editing is on.
+            If Button5.Text = "Lock Mode" And dg.CurrentRow.Index >= 0 Then
                 Button6.Enabled = True
             End If
             If Button5.Text = "Edit Mode" Then

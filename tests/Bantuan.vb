@@ -1,0 +1,67 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test starts on an emptied database holding only the first login admin / admin, and
+''' closes the forms it opened.
+''' </summary>
+Public MustInherit Class Uji
+    Implements IDisposable
+
+    Friend ReadOnly Property F As DRANOVAN.My.MyProject.MyForms
+        Get
+            Return DRANOVAN.My.MyProject.Forms
+        End Get
+    End Property
+
+    Protected Sub New()
+        For Each tabel In {tblbarang, tblbarangsatuan, tblbarangmerek, tblbarangjenis, tblsupplier, tblpegawai, tblpelanggan, tblbeli, tblbelidetail, tblretur, tblreturdetail, tbljual, tbljualdetail, tblkas, tblstok, tbluser, tblmasabarang}
+            exedb("DELETE FROM " & tabel)
+        Next
+        exedb("INSERT INTO tbluser VALUES ('admin', 'admin', 1)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs aksi, answering every message box it opens with the button pilih (or OK), and
+    ''' returns how many were answered.
+    ''' </summary>
+    Protected Function jawab(ByVal aksi As Action, Optional ByVal pilih As String = "Yes") As Integer
+        Dim jml As Integer = 0
+        Dim pewaktu As New Timer With {.Interval = 50}
+        AddHandler pewaktu.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                         Dim tombol = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = pilih OrElse b.Text.Replace("&", "") = "OK")
+                                         If tombol IsNot Nothing Then
+                                             jml += 1
+                                             tombol.PerformClick()
+                                         End If
+                                     Next
+                                 End Sub
+        pewaktu.Start()
+        Try
+            aksi()
+        Finally
+            pewaktu.Dispose()
+        End Try
+        Return jml
+    End Function
+
+    Protected Function nilai(ByVal sql As String, ByVal ParamArray p() As Object) As Object
+        Return ambilnilai(sql, p)
+    End Function
+
+    ''' <summary>
+    ''' Logs in through FrmMasuk as the program starts it.
+    ''' </summary>
+    Protected Sub masuk(ByVal id As String, ByVal sandi As String)
+        F.FrmMasuk.Show()
+        F.FrmMasuk.TextBox1.Text = id
+        F.FrmMasuk.TextBox2.Text = sandi
+        F.FrmMasuk.Button1.PerformClick()
+    End Sub
+End Class
