@@ -258,10 +258,11 @@ Public Class FrmMasterData
         If TextBox3.Text = "2" Then
             dg.DataSource = dt
             bnd.DataSource = dt
+            ' Unbinding leaves no column to colour until bru builds them.
+            dg.Columns(0).DefaultCellStyle.ForeColor = Color.Blue
         ElseIf TextBox3.Text = "1" Then
             dg.DataSource = Nothing
         End If
-        dg.Columns(0).DefaultCellStyle.ForeColor = Color.Blue
     End Sub
     ''' <summary>
     ''' Escapes a value for a single-quoted MySQL string. A backslash becomes two and a quote is
@@ -542,9 +543,9 @@ Public Class FrmMasterData
                     hasil = ("'" & amankan(dg.Item(14, norow).Value) & "'")
                 End If
             ElseIf nocol = 8 Then
-                ' The date cell text is parsed through the DateTimePicker and written as
+                ' The date cell is converted into the DateTimePicker's Value (its Text takes only its own display format) and written as
                 ' yyyy-MM-dd, the form MySQL takes for a DATE literal.
-                ls.Text = dg.Item(8, norow).Value   ''' menampung data yang sudah
+                ls.Value = dg.Item(8, norow).Value   ''' menampung data yang sudah
                 hasil = "'" & Format(ls.Value.Date, "yyyy-MM-dd") & "'"
             Else
                 hasil = "'" & amankan(co) & "'"

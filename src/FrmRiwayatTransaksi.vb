@@ -226,7 +226,7 @@ Public Class FrmRiwayatTransaksi
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The DateTimePicker turns the cell text back into a date so it can be reformatted for the
+        ' The DateTimePicker's Value turns the cell back into a date so it can be reformatted for the
         ' report key.
         Dim dt As New DateTimePicker
         FrmMenuUtama.ambil_form(FrmLaporan)
@@ -237,21 +237,21 @@ Public Class FrmRiwayatTransaksi
         ElseIf TextBox1.Text = 2 Then
             FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
         ElseIf TextBox1.Text = 3 Then
-            dt.Text = dg3(1, dg3.CurrentRow.Index).Value
+            dt.Value = dg3(1, dg3.CurrentRow.Index).Value
             ' Cash and monthly reports take a month key (MMM-yy). Stock and sales reports take a
             ' day key (dd-MMM-yy).
             FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "MMM-yy")
         ElseIf TextBox1.Text = 4 Then
-            dt.Text = dg7(1, dg7.CurrentRow.Index).Value
+            dt.Value = dg7(1, dg7.CurrentRow.Index).Value
             FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 5 Then
-            dt.Text = dg7(1, dg7.CurrentRow.Index).Value
+            dt.Value = dg7(1, dg7.CurrentRow.Index).Value
             FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 6 Then
             ' RadioButton1 is set by clicking dg8 and RadioButton2 by clicking dg9, so printing
             ' uses whichever grid was clicked last.
             If RadioButton1.Checked = True Then
-                dt.Text = dg8(2, dg8.CurrentRow.Index).Value
+                dt.Value = dg8(2, dg8.CurrentRow.Index).Value
                 FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "MMM-yy")
             Else
                 FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value

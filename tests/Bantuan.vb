@@ -28,16 +28,18 @@ Public MustInherit Class Uji
 
     ''' <summary>
     ''' Runs aksi, answering every message box it opens with the button pilih (or OK), and
-    ''' returns how many were answered.
+    ''' returns the messages in the order they came.
     ''' </summary>
-    Protected Function jawab(ByVal aksi As Action, Optional ByVal pilih As String = "Yes") As Integer
-        Dim jml As Integer = 0
+    Protected Function jawab(ByVal aksi As Action, Optional ByVal pilih As String = "Yes") As List(Of String)
+        Dim pesan As New List(Of String)
         Dim pewaktu As New Timer With {.Interval = 50}
         AddHandler pewaktu.Tick, Sub()
                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
                                          Dim tombol = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = pilih OrElse b.Text.Replace("&", "") = "OK")
                                          If tombol IsNot Nothing Then
-                                             jml += 1
+                                             ' Mono's message box keeps its text in msgbox_text.
+                                             Dim teks = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                             pesan.Add(If(teks Is Nothing, f.Text, teks.GetValue(f)))
                                              tombol.PerformClick()
                                          End If
                                      Next
@@ -48,7 +50,7 @@ Public MustInherit Class Uji
         Finally
             pewaktu.Dispose()
         End Try
-        Return jml
+        Return pesan
     End Function
 
     Protected Function nilai(ByVal sql As String, ByVal ParamArray p() As Object) As Object
@@ -65,3 +67,14 @@ Public MustInherit Class Uji
         F.FrmMasuk.Button1.PerformClick()
     End Sub
 End Class
+
+Public Module Klik
+    ''' <summary>
+    ''' Clicks a grid cell as a user does: it becomes the current cell and CellClick is raised.
+    ''' </summary>
+    <Runtime.CompilerServices.Extension>
+    Public Sub klik(ByVal dg As DataGridView, ByVal kolom As Integer, ByVal baris As Integer)
+        dg.CurrentCell = dg(kolom, baris)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, {New DataGridViewCellEventArgs(kolom, baris)})
+    End Sub
+End Module

@@ -23,9 +23,9 @@ Public Class UjiMasuk
 
     <Fact>
     Public Sub Pasangan_salah_atau_kotak_kosong_ditolak()
-        Assert.Equal(1, jawab(Sub() masuk("admin", "salah")))
-        Assert.Equal(1, jawab(Sub() masuk("", "admin")))
-        Assert.Equal(1, jawab(Sub() masuk("admin", "")))
+        Assert.Equal({"User ID atau password salah!"}, jawab(Sub() masuk("admin", "salah")))
+        Assert.Equal({"User ID dan password harus diisi!"}, jawab(Sub() masuk("", "admin")))
+        Assert.Equal({"User ID dan password harus diisi!"}, jawab(Sub() masuk("admin", "")))
         Assert.True(F.FrmMasuk.Visible)
         Assert.False(F.FrmMenuUtama.Visible)
     End Sub
