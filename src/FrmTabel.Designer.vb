@@ -22,12 +22,16 @@ Partial Class FrmTabel
         Me.dg = New System.Windows.Forms.DataGridView()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         CType(Me.dg, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
         'dg
         '
+        Me.dg.AllowUserToAddRows = False
+        Me.dg.AllowUserToDeleteRows = False
         Me.dg.BackgroundColor = System.Drawing.SystemColors.Control
         Me.dg.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dg.Name = "dg"
@@ -36,6 +40,8 @@ Partial Class FrmTabel
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.Button2)
+        Me.Panel1.Controls.Add(Me.Button3)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(500, 44)
@@ -49,6 +55,24 @@ Partial Class FrmTabel
         Me.Button1.TabIndex = 1
         Me.Button1.Text = "Simpan"
         Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(12, 6)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(75, 32)
+        Me.Button2.TabIndex = 2
+        Me.Button2.Text = "Tambah"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(93, 6)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(75, 32)
+        Me.Button3.TabIndex = 3
+        Me.Button3.Text = "Hapus"
+        Me.Button3.UseVisualStyleBackColor = True
         '
         'FrmTabel
         '
@@ -67,4 +91,6 @@ Partial Class FrmTabel
     Friend WithEvents dg As System.Windows.Forms.DataGridView
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
 End Class

@@ -27,8 +27,19 @@ Public Class FrmTabel
         If Visible Then tampil()
     End Sub
 
+    ' Rows are added and removed through the bound table, which the grid follows.
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        dg.DataSource.Rows.Add()
+        dg.CurrentCell = dg(0, dg.RowCount - 1)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If dg.CurrentRow IsNot Nothing Then dg.CurrentRow.DataBoundItem.Delete()
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        dg.EndEdit()
+        ' The row being edited reaches the table only when its edit ends.
+        dg.EndEdit() : BindingContext(dg.DataSource).EndCurrentEdit()
         Try
             If periksa(dg.DataSource) Then
                 daTabel.Update(dg.DataSource)
