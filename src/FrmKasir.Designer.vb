@@ -179,6 +179,7 @@ Partial Class FrmKasir
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(12, 349)
         Me.Label8.Text = "PPN %"
+        Me.Label8.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Label8.Name = "Label8"
         '
         'TextBox7
@@ -186,6 +187,7 @@ Partial Class FrmKasir
         Me.TextBox7.Location = New System.Drawing.Point(60, 346)
         Me.TextBox7.Size = New System.Drawing.Size(50, 20)
         Me.TextBox7.Text = "0"
+        Me.TextBox7.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.TabIndex = 9
         '
@@ -194,6 +196,7 @@ Partial Class FrmKasir
         Me.Label9.AutoSize = True
         Me.Label9.Location = New System.Drawing.Point(120, 349)
         Me.Label9.Text = "POT %"
+        Me.Label9.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Label9.Name = "Label9"
         '
         'TextBox8
@@ -201,6 +204,7 @@ Partial Class FrmKasir
         Me.TextBox8.Location = New System.Drawing.Point(168, 346)
         Me.TextBox8.Size = New System.Drawing.Size(50, 20)
         Me.TextBox8.Text = "0"
+        Me.TextBox8.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.TabIndex = 10
         '
@@ -209,6 +213,7 @@ Partial Class FrmKasir
         Me.Label10.AutoSize = True
         Me.Label10.Location = New System.Drawing.Point(228, 349)
         Me.Label10.Text = "Total"
+        Me.Label10.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Label10.Name = "Label10"
         '
         'TextBox9
@@ -216,6 +221,7 @@ Partial Class FrmKasir
         Me.TextBox9.Location = New System.Drawing.Point(270, 346)
         Me.TextBox9.Size = New System.Drawing.Size(150, 20)
         Me.TextBox9.ReadOnly = True
+        Me.TextBox9.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.TabIndex = 11
         '

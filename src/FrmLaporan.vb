@@ -25,7 +25,7 @@ Public Class FrmLaporan
             Select Case FrmRiwayatTransaksi.TextBox1.Text
                 Case "1"
                     judul = "Laporan Pembelian"
-                    sql = "SELECT " & tblbeli & ".no_pembelian, " & tblbeli & ".kode_supplier, nama_supplier, tanggal_beli, ppn, pot, " & tblbelidetail & ".kode_barang, nama_barang, jumlah_beli, harga_beli FROM " & tblbeli & jointbl(tblsupplier, tblbeli, "kode_supplier") & jointbl(tblbelidetail, tblbeli, "no_pembelian") & jointbl(tblbarang, tblbelidetail, "kode_barang") & " WHERE " & tblbeli & ".no_pembelian = @p0"
+                    sql = "SELECT " & tblbeli & ".no_pembelian, " & tblbeli & ".kode_supplier, nama_supplier, tanggal_beli, " & tblbeli & ".ppn, " & tblbeli & ".pot, " & tblbelidetail & ".kode_barang, nama_barang, jumlah_beli, harga_beli FROM " & tblbeli & jointbl(tblsupplier, tblbeli, "kode_supplier") & jointbl(tblbelidetail, tblbeli, "no_pembelian") & jointbl(tblbarang, tblbelidetail, "kode_barang") & " WHERE " & tblbeli & ".no_pembelian = @p0"
                 Case "2"
                     judul = "Laporan Retur"
                     sql = "SELECT " & tblretur & ".no_retur, no_pembelian, tanggal_retur, " & tblreturdetail & ".kode_barang, nama_barang, jumlah_retur FROM " & tblretur & jointbl(tblreturdetail, tblretur, "no_retur") & jointbl(tblbarang, tblreturdetail, "kode_barang") & " WHERE " & tblretur & ".no_retur = @p0"
