@@ -543,8 +543,9 @@ Public Class FrmMasterData
                     hasil = ("'" & amankan(dg.Item(14, norow).Value) & "'")
                 End If
             ElseIf nocol = 8 Then
-                ' The date cell is converted into the DateTimePicker's Value (its Text takes only its own display format) and written as
-                ' yyyy-MM-dd, the form MySQL takes for a DATE literal.
+                ' The date cell is converted through the DateTimePicker's Value (its Text takes only
+                ' its own display format) and written as yyyy-MM-dd, the form MySQL takes for a DATE
+                ' literal.
                 ls.Value = dg.Item(8, norow).Value   ''' menampung data yang sudah
                 hasil = "'" & Format(ls.Value.Date, "yyyy-MM-dd") & "'"
             Else
@@ -625,7 +626,7 @@ Public Class FrmMasterData
     Private Sub dg_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellClick
         If dg.RowCount <> 0 Then
             ' Button5's text is the mode flag, where "Lock Mode" means editing is on.
-            If Button5.Text = "Lock Mode" And dg.CurrentRow.Index >= 0 Then
+            If Button5.Text = "Lock Mode" Then
                 Button6.Enabled = True
             End If
             If Button5.Text = "Edit Mode" Then
