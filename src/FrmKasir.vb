@@ -54,20 +54,12 @@ Public Class FrmKasir
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Try
-            If Not ada(tblpelanggan, "kode_pelanggan", TextBox2.Text) Then
-                MsgBox("Kode pelanggan tidak ditemukan!", MsgBoxStyle.Critical, "Notification")
-            ElseIf cekbarang(dg) Then
-                Dim tanggal As Date = Date.ParseExact(TextBox3.Text, "dd MMMM yyyy", Globalization.CultureInfo.CurrentCulture)
-                Dim total As Decimal = hitung()
-                exedb("INSERT INTO " & tbljual & " (no_jual, kode_pelanggan, tanggal_jual, jam_jual, ppn, pot, total_harga, id_user, id_pc) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", TextBox1.Text, TextBox2.Text, tanggal, TextBox43.Text, Val(TextBox7.Text), Val(TextBox8.Text), total, FrmMasuk.TextBox1.Text, TextBox4.Text)
-                simpanbaris(dg, tbljualdetail, "no_jual", TextBox1.Text, tanggal, True)
-                catatkas(tanggal, "total_penjualan", total)
-                MsgBox("Sukses disimpan!", MsgBoxStyle.Information, "Notification")
-                baru()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "Notification")
-        End Try
+        If simpantransaksi(tblpelanggan, "kode_pelanggan", TextBox2.Text, "Kode pelanggan tidak ditemukan!", dg, Sub()
+            Dim tanggal As Date = Date.ParseExact(TextBox3.Text, "dd MMMM yyyy", Globalization.CultureInfo.CurrentCulture)
+            Dim total As Decimal = hitung()
+            exedb("INSERT INTO " & tbljual & " (no_jual, kode_pelanggan, tanggal_jual, jam_jual, ppn, pot, total_harga, id_user, id_pc) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", TextBox1.Text, TextBox2.Text, tanggal, TextBox43.Text, Val(TextBox7.Text), Val(TextBox8.Text), total, FrmMasuk.TextBox1.Text, TextBox4.Text)
+            simpanbaris(dg, tbljualdetail, "no_jual", TextBox1.Text, tanggal, True)
+            catatkas(tanggal, "total_penjualan", total)
+        End Sub) Then baru()
     End Sub
 End Class

@@ -17,21 +17,12 @@ Public Class FrmPembelianBrg
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        dg.EndEdit()
-        Try
-            If Not ada(tblsupplier, "kode_supplier", TextBox2.Text) Then
-                MsgBox("Kode supplier tidak ditemukan!", MsgBoxStyle.Critical, "Notification")
-            ElseIf cekbarang(dg) Then
-                Dim tanggal As Date = DateTimePicker1.Value.Date
-                exedb("INSERT INTO " & tblbeli & " (no_pembelian, kode_supplier, tanggal_beli, ppn, pot) VALUES (@p0, @p1, @p2, @p3, @p4)", TextBox1.Text, TextBox2.Text, tanggal, Val(TextBox3.Text), Val(TextBox4.Text))
-                simpanbaris(dg, tblbelidetail, "no_pembelian", TextBox1.Text, tanggal, False)
-                Dim jumlah As Decimal = ambilnilai("SELECT SUM(jumlah_beli * harga_beli) FROM " & tblbelidetail & " WHERE no_pembelian = @p0", TextBox1.Text)
-                catatkas(tanggal, "total_pembelian", hitungtotal(jumlah, Val(TextBox3.Text), Val(TextBox4.Text)))
-                MsgBox("Sukses disimpan!", MsgBoxStyle.Information, "Notification")
-                baru()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "Notification")
-        End Try
+        Dim tanggal As Date = DateTimePicker1.Value.Date
+        If simpantransaksi(tblsupplier, "kode_supplier", TextBox2.Text, "Kode supplier tidak ditemukan!", dg, Sub()
+            exedb("INSERT INTO " & tblbeli & " (no_pembelian, kode_supplier, tanggal_beli, ppn, pot) VALUES (@p0, @p1, @p2, @p3, @p4)", TextBox1.Text, TextBox2.Text, tanggal, Val(TextBox3.Text), Val(TextBox4.Text))
+            simpanbaris(dg, tblbelidetail, "no_pembelian", TextBox1.Text, tanggal, False)
+            Dim jumlah As Decimal = ambilnilai("SELECT SUM(jumlah_beli * harga_beli) FROM " & tblbelidetail & " WHERE no_pembelian = @p0", TextBox1.Text)
+            catatkas(tanggal, "total_pembelian", hitungtotal(jumlah, Val(TextBox3.Text), Val(TextBox4.Text)))
+        End Sub) Then baru()
     End Sub
 End Class

@@ -15,21 +15,12 @@ Public Class FrmReturBrg
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        dg.EndEdit()
-        Try
-            If Not ada(tblbeli, "no_pembelian", TextBox2.Text) Then
-                MsgBox("No pembelian tidak ditemukan!", MsgBoxStyle.Critical, "Notification")
-            ElseIf cekbarang(dg) Then
-                Dim tanggal As Date = DateTimePicker1.Value.Date
-                exedb("INSERT INTO " & tblretur & " (no_retur, no_pembelian, tanggal_retur) VALUES (@p0, @p1, @p2)", TextBox1.Text, TextBox2.Text, tanggal)
-                simpanbaris(dg, tblreturdetail, "no_retur", TextBox1.Text, tanggal, True)
-                Dim nilai As Decimal = ambilnilai("SELECT IFNULL(SUM(r.jumlah_retur * b.harga_beli), 0) FROM " & tblreturdetail & " r JOIN " & tblbelidetail & " b ON b.kode_barang = r.kode_barang AND b.no_pembelian = @p1 WHERE r.no_retur = @p0", TextBox1.Text, TextBox2.Text)
-                catatkas(tanggal, "total_retur", nilai)
-                MsgBox("Sukses disimpan!", MsgBoxStyle.Information, "Notification")
-                baru()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "Notification")
-        End Try
+        Dim tanggal As Date = DateTimePicker1.Value.Date
+        If simpantransaksi(tblbeli, "no_pembelian", TextBox2.Text, "No pembelian tidak ditemukan!", dg, Sub()
+            exedb("INSERT INTO " & tblretur & " (no_retur, no_pembelian, tanggal_retur) VALUES (@p0, @p1, @p2)", TextBox1.Text, TextBox2.Text, tanggal)
+            simpanbaris(dg, tblreturdetail, "no_retur", TextBox1.Text, tanggal, True)
+            Dim nilai As Decimal = ambilnilai("SELECT IFNULL(SUM(r.jumlah_retur * b.harga_beli), 0) FROM " & tblreturdetail & " r JOIN " & tblbelidetail & " b ON b.kode_barang = r.kode_barang AND b.no_pembelian = @p1 WHERE r.no_retur = @p0", TextBox1.Text, TextBox2.Text)
+            catatkas(tanggal, "total_retur", nilai)
+        End Sub) Then baru()
     End Sub
 End Class

@@ -38,6 +38,27 @@ Module Transaksi
     End Function
 
     ''' <summary>
+    ''' Saves a transaction when the code in kolom of tabel is known and its goods rows pass
+    ''' cekbarang: tulis writes it, then the success message; any other case gives its message.
+    ''' True when it was saved.
+    ''' </summary>
+    Function simpantransaksi(ByVal tabel As String, ByVal kolom As String, ByVal kode As String, ByVal pesan As String, ByVal dg As DataGridView, ByVal tulis As Action) As Boolean
+        dg.EndEdit()
+        Try
+            If Not ada(tabel, kolom, kode) Then
+                MsgBox(pesan, MsgBoxStyle.Critical, "Notification")
+            ElseIf cekbarang(dg) Then
+                tulis()
+                MsgBox("Sukses disimpan!", MsgBoxStyle.Information, "Notification")
+                Return True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Notification")
+        End Try
+        Return False
+    End Function
+
+    ''' <summary>
     ''' Writes each goods row into the detail table under the transaction's number, and adds its
     ''' quantity to the stock of that date as barang_masuk, or as barang_keluar when keluar is set.
     ''' </summary>
