@@ -53,10 +53,6 @@ Public MustInherit Class Uji
         Return pesan
     End Function
 
-    Protected Function nilai(ByVal sql As String, ByVal ParamArray p() As Object) As Object
-        Return ambilnilai(sql, p)
-    End Function
-
     ''' <summary>
     ''' Logs in through FrmMasuk as the program starts it.
     ''' </summary>

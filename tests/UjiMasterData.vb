@@ -23,7 +23,7 @@ Public Class UjiMasterData
             m.dg(9, r).Value = "PCS" : m.dg(10, r).Value = "M01" : m.dg(11, r).Value = "J01" : m.dg(12, r).Value = "SPL0000001"
         Next
         Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
-        Assert.Equal("PCS M01 J01 SPL0000001", nilai("SELECT CONCAT_WS(' ', kode_satuan, kode_merek, kode_jenis, kode_supplier) FROM tblbarang WHERE kode_barang = 'BRG0000002'"))
+        Assert.Equal("PCS M01 J01 SPL0000001", ambilnilai("SELECT CONCAT_WS(' ', kode_satuan, kode_merek, kode_jenis, kode_supplier) FROM tblbarang WHERE kode_barang = 'BRG0000002'"))
 
         ' The next table numbers its own rows and takes no values left from the goods.
         F.FrmMenuUtama.DataSupplierToolStripMenuItem.PerformClick()
@@ -33,7 +33,7 @@ Public Class UjiMasterData
             m.dg(c, 0).Value = "S" & c
         Next
         Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
-        Assert.Equal("S3", nilai("SELECT kota FROM tblsupplier WHERE kode_supplier = 'SPL0000002'"))
+        Assert.Equal("S3", ambilnilai("SELECT kota FROM tblsupplier WHERE kode_supplier = 'SPL0000002'"))
 
         ' Pegawai: No KTP typed, a date and the three combo columns.
         F.FrmMenuUtama.DataPegawaiToolStripMenuItem.PerformClick()
@@ -44,7 +44,7 @@ Public Class UjiMasterData
         m.dg(8, 0).Value = New Date(1990, 5, 17).ToShortDateString
         m.dg(12, 0).Value = "Perempuan" : m.dg(13, 0).Value = "Islam" : m.dg(14, 0).Value = "Menikah"
         Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
-        Assert.Equal("1990-05-17 Perempuan Islam Menikah", nilai("SELECT CONCAT_WS(' ', tanggal_lahir, jenis_kelamin, agama, status) FROM tblpegawai WHERE no_ktp = '30'"))
+        Assert.Equal("1990-05-17 Perempuan Islam Menikah", ambilnilai("SELECT CONCAT_WS(' ', tanggal_lahir, jenis_kelamin, agama, status) FROM tblpegawai WHERE no_ktp = '30'"))
     End Sub
 
     <Fact>
@@ -61,7 +61,7 @@ Public Class UjiMasterData
             Assert.Equal(pengguna = "tamu", pesan.Contains("Tidak mendapatkan akses!"))
             F.FrmMenuUtama.KeluarToolStripMenuItem.PerformClick()
         Next
-        Assert.Equal("Klaten admin", nilai("SELECT kota FROM tblsupplier"))
+        Assert.Equal("Klaten admin", ambilnilai("SELECT kota FROM tblsupplier"))
     End Sub
 
     <Fact>
@@ -75,6 +75,6 @@ Public Class UjiMasterData
         m.dg.klik(1, 0)
         Assert.Equal({"Apakah anda yakin ingin menghapus ini?"}, jawab(Sub() m.Button6.PerformClick()))
         Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
-        Assert.Equal("SPL0000002", nilai("SELECT GROUP_CONCAT(kode_supplier) FROM tblsupplier"))
+        Assert.Equal("SPL0000002", ambilnilai("SELECT GROUP_CONCAT(kode_supplier) FROM tblsupplier"))
     End Sub
 End Class

@@ -39,7 +39,7 @@ Public Class UjiPendukung
                                                                                                tambah(g, "J01", "Makanan")
                                                                                            End Sub)
         Assert.Equal({"Sukses disimpan!"}, pesan)
-        Assert.Equal("Makanan", nilai("SELECT keterangan FROM tblbarangjenis WHERE kode_jenis = 'J01'"))
+        Assert.Equal("Makanan", ambilnilai("SELECT keterangan FROM tblbarangjenis WHERE kode_jenis = 'J01'"))
     End Sub
 
     <Fact>
@@ -48,9 +48,9 @@ Public Class UjiPendukung
         masuk("admin", "admin")
         Dim pesan = buka(F.FrmMenuUtama.MasaBerlakuBarangToolStripMenuItem, F.FrmMasaBarang, Sub(g) tambah(g, "BRG0000009", New Date(2027, 1, 31)))
         Assert.Equal({"Kode barang BRG0000009 tidak ditemukan!"}, pesan)
-        Assert.Equal(0L, nilai("SELECT COUNT(*) FROM tblmasabarang"))
+        Assert.Equal(0L, ambilnilai("SELECT COUNT(*) FROM tblmasabarang"))
         buka(F.FrmMenuUtama.MasaBerlakuBarangToolStripMenuItem, F.FrmMasaBarang, Sub(g) tambah(g, "BRG0000001", New Date(2027, 1, 31)))
-        Assert.Equal(New Date(2027, 1, 31), nilai("SELECT masa_berlaku FROM tblmasabarang WHERE kode_barang = 'BRG0000001'"))
+        Assert.Equal(New Date(2027, 1, 31), ambilnilai("SELECT masa_berlaku FROM tblmasabarang WHERE kode_barang = 'BRG0000001'"))
     End Sub
 
     <Fact>

@@ -9,11 +9,11 @@ Public Class UjiTransaksi
     End Sub
 
     Private Function stok(ByVal kode As String, ByVal tanggal As Date) As String
-        Return nilai("SELECT CONCAT_WS(' ', stok_awal, barang_masuk, barang_keluar, stok_akhir) FROM tblstok WHERE kode_barang = @p0 AND tanggal_stok = @p1", kode, tanggal)
+        Return ambilnilai("SELECT CONCAT_WS(' ', stok_awal, barang_masuk, barang_keluar, stok_akhir) FROM tblstok WHERE kode_barang = @p0 AND tanggal_stok = @p1", kode, tanggal)
     End Function
 
     Private Function kas(ByVal tanggal As Date) As String
-        Return nilai("SELECT CONCAT_WS(' ', total_pembelian, total_retur, total_penjualan) FROM tblkas WHERE tanggal_kas = @p0", tanggal)
+        Return ambilnilai("SELECT CONCAT_WS(' ', total_pembelian, total_retur, total_penjualan) FROM tblkas WHERE tanggal_kas = @p0", tanggal)
     End Function
 
     <Fact>
@@ -38,7 +38,7 @@ Public Class UjiTransaksi
         r.TextBox2.Text = "PBL0000001"
         r.dg.Rows.Add("BRG0000002", "1")
         Assert.Equal({"Sukses disimpan!"}, jawab(Sub() r.Button1.PerformClick()))
-        Assert.Equal("BRG0000002 1", nilai("SELECT CONCAT_WS(' ', kode_barang, jumlah_retur) FROM tblreturdetail WHERE no_retur = 'RTR0000001'"))
+        Assert.Equal("BRG0000002 1", ambilnilai("SELECT CONCAT_WS(' ', kode_barang, jumlah_retur) FROM tblreturdetail WHERE no_retur = 'RTR0000001'"))
 
         F.FrmMenuUtama.KasirToolStripMenuItem.PerformClick()
         Dim k = F.FrmKasir
@@ -52,8 +52,8 @@ Public Class UjiTransaksi
         Assert.Equal(13500D, k.dg(5, 0).Value)
         Assert.Equal(Format(31350, "N0"), k.TextBox9.Text)
         Assert.Equal({"Sukses disimpan!"}, jawab(Sub() k.Button1.PerformClick()))
-        Assert.Equal("PLG0000001 10:15:00 10 0 31350.00 admin " & k.TextBox4.Text, nilai("SELECT CONCAT_WS(' ', kode_pelanggan, jam_jual, ppn, pot, total_harga, id_user, id_pc) FROM tbljual WHERE no_jual = 'PJL0000001' AND tanggal_jual = CURDATE()"))
-        Assert.Equal(5D, nilai("SELECT SUM(jumlah_jual) FROM tbljualdetail WHERE no_jual = 'PJL0000001'"))
+        Assert.Equal("PLG0000001 10:15:00 10 0 31350.00 admin " & k.TextBox4.Text, ambilnilai("SELECT CONCAT_WS(' ', kode_pelanggan, jam_jual, ppn, pot, total_harga, id_user, id_pc) FROM tbljual WHERE no_jual = 'PJL0000001' AND tanggal_jual = CURDATE()"))
+        Assert.Equal(5D, ambilnilai("SELECT SUM(jumlah_jual) FROM tbljualdetail WHERE no_jual = 'PJL0000001'"))
         Assert.Equal("PJL0000002", k.TextBox1.Text)
 
         ' Today's stock starts from yesterday's stok_akhir.
@@ -92,6 +92,6 @@ Public Class UjiTransaksi
         k.TextBox5.Text = "BRG0000001" : k.Button2.PerformClick()
         Assert.Equal({"Kode pelanggan tidak ditemukan!"}, jawab(Sub() k.Button1.PerformClick()))
 
-        Assert.Equal(0L, nilai("SELECT (SELECT COUNT(*) FROM tblbeli) + (SELECT COUNT(*) FROM tblretur) + (SELECT COUNT(*) FROM tbljual) + (SELECT COUNT(*) FROM tblkas) + (SELECT COUNT(*) FROM tblstok)"))
+        Assert.Equal(0L, ambilnilai("SELECT (SELECT COUNT(*) FROM tblbeli) + (SELECT COUNT(*) FROM tblretur) + (SELECT COUNT(*) FROM tbljual) + (SELECT COUNT(*) FROM tblkas) + (SELECT COUNT(*) FROM tblstok)"))
     End Sub
 End Class
