@@ -7,7 +7,7 @@ Public Class FrmMasuk
             MsgBox("User ID dan password harus diisi!", MsgBoxStyle.Exclamation, "Notification")
             Exit Sub
         End If
-        cari("SELECT menyimpan FROM " & tbluser & " WHERE id_user = @p0 AND password = @p1", TextBox1.Text, TextBox2.Text)
+        cari("SELECT IFNULL(menyimpan, 0) AS menyimpan FROM " & tbluser & " WHERE id_user = @p0 AND password = @p1", TextBox1.Text, TextBox2.Text)
         If dr.Read Then
             FrmMenuUtama.CheckBox1.Checked = dr("menyimpan")
             dr.Close()

@@ -229,7 +229,6 @@ Public Class FrmRiwayatTransaksi
         ' The DateTimePicker's Value turns the cell back into a date so it can be reformatted for the
         ' report key.
         Dim dt As New DateTimePicker
-        FrmMenuUtama.ambil_form(FrmLaporan)
         FrmLaporan.TextBox2.Text = "1"
 
         If TextBox1.Text = 1 Then
@@ -258,6 +257,7 @@ Public Class FrmRiwayatTransaksi
             End If
         End If
 
+        FrmMenuUtama.ambil_form(FrmLaporan)
         Try
             FrmLaporan.printlaporan()
         Catch ex As Exception

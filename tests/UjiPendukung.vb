@@ -58,11 +58,16 @@ Public Class UjiPendukung
         masuk("admin", "admin")
         F.FrmMenuUtama.TambahPenggunaToolStripMenuItem.PerformClick()
         Dim u = F.FrmManagemenUser
-        tambah(u.dg, "gudang", "g123", False)
+        ' gudang's menyimpan box is left unticked, kepala's is ticked.
+        tambah(u.dg, "gudang", "g123")
+        tambah(u.dg, "kepala", "k123", True)
         Assert.Equal({"Sukses disimpan!"}, jawab(Sub() u.Button1.PerformClick()))
         F.FrmMenuUtama.KeluarToolStripMenuItem.PerformClick()
         masuk("gudang", "g123")
         Assert.True(F.FrmMenuUtama.Visible)
         Assert.False(F.FrmMenuUtama.CheckBox1.Checked)
+        F.FrmMenuUtama.KeluarToolStripMenuItem.PerformClick()
+        masuk("kepala", "k123")
+        Assert.True(F.FrmMenuUtama.CheckBox1.Checked)
     End Sub
 End Class
