@@ -330,13 +330,13 @@ Public Class FrmMasterData
         End If
     End Sub
     ''' <summary>
-    ''' Numbers every grid row from the current count of codes: row i gets count + i + 1, padded to
-    ''' seven digits after the prefix. With 41 codes and two rows this gives BRG0000042 and
-    ''' BRG0000043.
+    ''' Numbers every grid row from the highest code number: row i gets highest + i + 1, padded to
+    ''' seven digits after the prefix. With BRG0000041 the highest and two rows this gives BRG0000042
+    ''' and BRG0000043.
     ''' </summary>
     Sub tambah_no(ByVal dpn As String, ByVal kd As String, ByVal tbl As String)
         ''' pengurutan auto number
-        cari("SELECT COUNT(" & kd & ") as jml_kode FROM " & tbl)
+        cari("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) as jml_kode FROM " & tbl, Len(dpn) + 1)
         dr.Read()
         Dim sx As String = dr("jml_kode")
         Dim smb As String
@@ -574,7 +574,8 @@ Public Class FrmMasterData
             Dim i As Integer = 0
             Try
                 ' In mode "1" every grid row is new, so each one is inserted. A failing INSERT
-                ' ends the loop, and rows inserted before it stay inserted.
+                ' ends the loop, and rows inserted before it stay inserted. Once all are inserted,
+                ' Batal shows the list again, so Baru never offers a saved row as new.
                 If TextBox3.Text = "1" Then
                     ''' konfigurasi  kolom
                     Do While i <= (dg.RowCount - 1)
@@ -599,6 +600,7 @@ Public Class FrmMasterData
                         exedb("INSERT into " & sxs2 & " VALUES (" & a1 & a2 & a3 & a4 & a5 & a6 & a7 & a8 & a9 & a10 & a11 & a12 & ")")
                         i += 1
                     Loop
+                    Button9.PerformClick()
                 Else
                     ' In mode "2" the changes held in the bound table are written through da, but
                     ' only while the main form's CheckBox1 is checked.

@@ -5,11 +5,11 @@
 ''' </summary>
 Module Transaksi
     ''' <summary>
-    ''' The next number counted as FrmMasterData.tambah_no counts: the count of codes plus one,
+    ''' The next number counted as FrmMasterData.tambah_no counts: the highest code number plus one,
     ''' padded to seven digits after the prefix.
     ''' </summary>
     Function nomorbaru(ByVal dpn As String, ByVal kd As String, ByVal tbl As String) As String
-        Return dpn & Format(ambilnilai("SELECT COUNT(" & kd & ") FROM " & tbl) + 1, "0000000")
+        Return dpn & Format(ambilnilai("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) FROM " & tbl, Len(dpn) + 1) + 1, "0000000")
     End Function
 
     ''' <summary>

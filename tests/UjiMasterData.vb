@@ -76,5 +76,12 @@ Public Class UjiMasterData
         Assert.Equal({"Apakah anda yakin ingin menghapus ini?"}, jawab(Sub() m.Button6.PerformClick()))
         Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
         Assert.Equal("SPL0000002", ambilnilai("SELECT GROUP_CONCAT(kode_supplier) FROM tblsupplier"))
+        ' Baru after a deletion numbers past the highest code left, and after a save it offers only a new row.
+        m.Button2.PerformClick()
+        Assert.Equal("SPL0000003", m.dg(0, 0).Value)
+        m.dg(1, 0).Value = "Ketiga"
+        Assert.Equal({"Apakah anda yakin ingin menyimpan ini?"}, jawab(Sub() m.Button7.PerformClick()))
+        m.Button2.PerformClick()
+        Assert.Equal({"SPL0000004"}, m.dg.Rows.Cast(Of DataGridViewRow).Select(Function(b) b.Cells(0).Value))
     End Sub
 End Class
