@@ -5,17 +5,17 @@ Public Class FrmMenuUtama
     ''' because a top-level form cannot be placed inside another control. Label1 then shows the
     ''' hosted form's caption.
     ''' </summary>
-    Public Sub ambil_form(ByVal oxi As Form)
+    Public Sub ambil_form(ByVal frm As Form)
         Panel2.Controls.Clear()
 
-        oxi.TopLevel = False
-        Panel2.Controls.Add(oxi)
-        oxi.FormBorderStyle = FormBorderStyle.None
-        oxi.Dock = DockStyle.Fill
+        frm.TopLevel = False
+        Panel2.Controls.Add(frm)
+        frm.FormBorderStyle = FormBorderStyle.None
+        frm.Dock = DockStyle.Fill
 
-        oxi.Show()
+        frm.Show()
 
-        Label1.Text = oxi.Text
+        Label1.Text = frm.Text
 
     End Sub
 
@@ -143,13 +143,10 @@ Public Class FrmMenuUtama
     Private Sub FrmMenuUtama_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Shown fires once, so this label is not updated if CheckBox1 changes later. CheckBox1 is
         ' hidden, so only code can check it.
-        Dim x As Boolean = True
-
-        Dim Contoh As Boolean = CheckBox1.Checked
-        Select Case Contoh
-            Case Val("O")
+        Select Case CheckBox1.Checked
+            Case False
                 ToolStripStatusLabel5.Text = "Tidak dapat menyimpan"
-            Case x
+            Case True
                 ToolStripStatusLabel5.Text = "Dapat Menyimpan"
             Case Else
 
