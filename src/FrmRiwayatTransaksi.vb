@@ -1,27 +1,27 @@
 Imports MySql.Data.MySqlClient
 
 Public Class FrmRiwayatTransaksi
-    Dim i, s As Integer
-    Sub cek_rc(ByVal qru As String)
+    Dim i As Integer
+    Sub cek_rc(ByVal tbl As String)
         ProgressBar1.Value = 0
         ' The maximum is the row count of the whole table. The filtered and distinct queries that
         ' follow return no more rows than that, so Value = i + 1 stays within range.
-        cari("SELECT COUNT(*) as jml_rc FROM " & qru)
+        cari("SELECT COUNT(*) as jml_rc FROM " & tbl)
         dr.Read()
         ProgressBar1.Maximum = CInt(dr("jml_rc"))
         dr.Close()
     End Sub
 
     Sub cariblnthn()
-        ' kambing is the month name shown in dg8 column 1. kambing2 is the year-month key kept in
-        ' the hidden column 2 and used to filter the other queries.
-        cari("SELECT DISTINCT DATE_FORMAT(tanggal_jual,'%M %Y') AS kambing, DATE_FORMAT(tanggal_jual,'%Y-%m') AS kambing2 FROM " & tbljual)
+        ' nama_bulan is the month name shown in dg8 column 1. kode_bulan is the year-month key kept
+        ' in the hidden column 2 and used to filter the other queries.
+        cari("SELECT DISTINCT DATE_FORMAT(tanggal_jual,'%M %Y') AS nama_bulan, DATE_FORMAT(tanggal_jual,'%Y-%m') AS kode_bulan FROM " & tbljual)
         Dim ii As Integer = 0
         While dr.Read
             dg8.RowCount = ii + 1
             dg8(0, ii).Value = dg8.RowCount
-            dg8(1, ii).Value = dr.Item("kambing")
-            dg8(2, ii).Value = dr.Item("kambing2")
+            dg8(1, ii).Value = dr.Item("nama_bulan")
+            dg8(2, ii).Value = dr.Item("kode_bulan")
             ii = ii + 1
         End While
         dr.Close()
@@ -145,9 +145,9 @@ Public Class FrmRiwayatTransaksi
     ''' Hides every grid and clears the shared ones (dg5, dg6, dg7) before reloading, so rows from
     ''' the previous mode do not show in the new one.
     ''' </summary>
-    Sub bukals(ByVal qq As Integer, ByVal ss As String)
-        Me.Text = ss
-        TextBox1.Text = qq
+    Sub bukals(ByVal mode As Integer, ByVal judul As String)
+        Me.Text = judul
+        TextBox1.Text = mode
         dg5.Rows.Clear()
         dg6.Rows.Clear()
         dg7.Rows.Clear()
@@ -228,7 +228,7 @@ Public Class FrmRiwayatTransaksi
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The DateTimePicker's Value turns the cell back into a date so it can be reformatted for the
         ' report key.
-        Dim dt As New DateTimePicker
+        Dim tanggal As New DateTimePicker
         FrmLaporan.TextBox2.Text = "1"
 
         If TextBox1.Text = 1 Then
@@ -236,22 +236,22 @@ Public Class FrmRiwayatTransaksi
         ElseIf TextBox1.Text = 2 Then
             FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
         ElseIf TextBox1.Text = 3 Then
-            dt.Value = dg3(1, dg3.CurrentRow.Index).Value
+            tanggal.Value = dg3(1, dg3.CurrentRow.Index).Value
             ' Cash and monthly reports take a month key (MMM-yy). Stock and sales reports take a
             ' day key (dd-MMM-yy).
-            FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "MMM-yy")
+            FrmLaporan.TextBox1.Text = Format(tanggal.Value.Date, "MMM-yy")
         ElseIf TextBox1.Text = 4 Then
-            dt.Value = dg7(1, dg7.CurrentRow.Index).Value
-            FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "dd-MMM-yy")
+            tanggal.Value = dg7(1, dg7.CurrentRow.Index).Value
+            FrmLaporan.TextBox1.Text = Format(tanggal.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 5 Then
-            dt.Value = dg7(1, dg7.CurrentRow.Index).Value
-            FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "dd-MMM-yy")
+            tanggal.Value = dg7(1, dg7.CurrentRow.Index).Value
+            FrmLaporan.TextBox1.Text = Format(tanggal.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 6 Then
             ' RadioButton1 is set by clicking dg8 and RadioButton2 by clicking dg9, so printing
             ' uses whichever grid was clicked last.
             If RadioButton1.Checked = True Then
-                dt.Value = dg8(2, dg8.CurrentRow.Index).Value
-                FrmLaporan.TextBox1.Text = Format(dt.Value.Date, "MMM-yy")
+                tanggal.Value = dg8(2, dg8.CurrentRow.Index).Value
+                FrmLaporan.TextBox1.Text = Format(tanggal.Value.Date, "MMM-yy")
             Else
                 FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value
             End If
