@@ -338,39 +338,36 @@ Public Class FrmMasterData
         ''' pengurutan auto number
         cari("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) as jml_kode FROM " & tbl, Len(dpn) + 1)
         dr.Read()
-        Dim sx As String = dr("jml_kode")
-        Dim smb As String
-        Dim nms As String
+        Dim nomor As String = dr("jml_kode")
+        Dim nol As String
         Dim i As Integer = 0
         dr.Close()
         Do While i <= (dg.RowCount - 1)
-            ' sx is text. sx + 1 adds numerically and stores the digits back as text, so Len gives
-            ' the digit count.
-            sx = sx + 1
-            If Len(sx) = 1 Then
-                smb = "000000"
+            ' nomor is text. nomor + 1 adds numerically and stores the digits back as text, so Len
+            ' gives the digit count.
+            nomor = nomor + 1
+            If Len(nomor) = 1 Then
+                nol = "000000"
             End If
-            If Len(sx) = 2 Then
-                smb = "00000"
+            If Len(nomor) = 2 Then
+                nol = "00000"
             End If
-            If Len(sx) = 3 Then
-                smb = "0000"
+            If Len(nomor) = 3 Then
+                nol = "0000"
             End If
-            If Len(sx) = 4 Then
-                smb = "000"
+            If Len(nomor) = 4 Then
+                nol = "000"
             End If
-            If Len(sx) = 5 Then
-                smb = "00"
+            If Len(nomor) = 5 Then
+                nol = "00"
             End If
-            If Len(sx) = 6 Then
-                smb = "0"
+            If Len(nomor) = 6 Then
+                nol = "0"
             End If
-            If Len(sx) = 7 Then
-                smb = ""
+            If Len(nomor) = 7 Then
+                nol = ""
             End If
-            ' Mid from position 1 returns the whole string.
-            nms = Mid(sx, 1)
-            dg.Item(0, i).Value = dpn & smb & (nms.ToString)
+            dg.Item(0, i).Value = dpn & nol & nomor
             i += 1
         Loop
     End Sub
@@ -476,7 +473,7 @@ Public Class FrmMasterData
             End If
         End If
     End Sub
-    Dim sxs2 As String
+    Dim tbltujuan As String
     Dim a1 As String
     Dim a2 As String
     Dim a3 As String
@@ -495,17 +492,17 @@ Public Class FrmMasterData
     ''' 0 upward gives a VALUES list, e.g. 'BRG0000042','8991234','Sabun'.
     ''' </summary>
     Public Function check_data(ByVal nocol As Integer, ByVal norow As Integer) As String
-        Dim co As String = dg.Item(nocol, norow).Value
-        Dim c As String
+        Dim isi As String = dg.Item(nocol, norow).Value
+        Dim pemisah As String
         If nocol = 0 Then
-            c = ""
-        Else : c = ","
+            pemisah = ""
+        Else : pemisah = ","
         End If
         '''' kondisi form barang
         If TextBox2.Text = "brg" Then
             '''char,number database
             If nocol = 6 Or nocol = 7 Then
-                hasil = "'" & amankan(co) & "'"
+                hasil = "'" & amankan(isi) & "'"
             ElseIf nocol = 3 Or nocol = 4 Or nocol = 5 Or nocol = 8 Then
                 If nocol = 3 Then
                     hasil = ("'" & amankan(dg.Item(9, norow).Value) & "'")
@@ -521,17 +518,17 @@ Public Class FrmMasterData
                     hasil = ("'" & amankan(dg.Item(12, norow).Value) & "'")
                 End If
             Else
-                hasil = "'" & amankan(co) & "'"
+                hasil = "'" & amankan(isi) & "'"
             End If
         End If
         ''' kondisi form supplier
         If TextBox2.Text = "splr" Or TextBox2.Text = "plgn" Then
-            hasil = "'" & amankan(co) & "'"
+            hasil = "'" & amankan(isi) & "'"
         End If
         ''kondisi form pegawai
         If TextBox2.Text = "pgwi" Then
             If nocol = 0 Or nocol = 5 Then
-                hasil = "'" & amankan(co) & "'"
+                hasil = "'" & amankan(isi) & "'"
             ElseIf nocol = 9 Or nocol = 10 Or nocol = 11 Then
                 If nocol = 9 Then
                     hasil = ("'" & amankan(dg.Item(12, norow).Value) & "'")
@@ -546,28 +543,28 @@ Public Class FrmMasterData
                 ' The date cell is converted through the DateTimePicker's Value (its Text takes only
                 ' its own display format) and written as yyyy-MM-dd, the form MySQL takes for a DATE
                 ' literal.
-                ls.Value = dg.Item(8, norow).Value   ''' menampung data yang sudah
-                hasil = "'" & Format(ls.Value.Date, "yyyy-MM-dd") & "'"
+                tanggal.Value = dg.Item(8, norow).Value   ''' menampung data yang sudah
+                hasil = "'" & Format(tanggal.Value.Date, "yyyy-MM-dd") & "'"
             Else
-                hasil = "'" & amankan(co) & "'"
+                hasil = "'" & amankan(isi) & "'"
             End If
         End If
-        check_data = c & "" & hasil
+        check_data = pemisah & hasil
     End Function
-    Dim ls As New DateTimePicker
+    Dim tanggal As New DateTimePicker
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         If TextBox2.Text = "brg" Then
-            sxs2 = tblbarang
+            tbltujuan = tblbarang
         End If
         If TextBox2.Text = "splr" Then
-            sxs2 = tblsupplier
+            tbltujuan = tblsupplier
         End If
         If TextBox2.Text = "pgwi" Then
-            sxs2 = tblpegawai
+            tbltujuan = tblpegawai
         End If
         If TextBox2.Text = "plgn" Then
-            sxs2 = tblpelanggan
+            tbltujuan = tblpelanggan
         End If
 
         If MsgBox("Apakah anda yakin ingin menyimpan ini?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Notification") = MsgBoxResult.Yes Then
@@ -587,17 +584,17 @@ Public Class FrmMasterData
                         a4 = check_data(3, i)
                         a5 = check_data(4, i)
                         a6 = check_data(5, i)
-                        If sxs2 = tblbarang Or sxs2 = tblpegawai Then
+                        If tbltujuan = tblbarang Or tbltujuan = tblpegawai Then
                             a7 = check_data(6, i)
                             a8 = check_data(7, i)
                             a9 = check_data(8, i)
-                            If sxs2 = tblpegawai Then
+                            If tbltujuan = tblpegawai Then
                                 a10 = check_data(9, i)
                                 a11 = check_data(10, i)
                                 a12 = check_data(11, i)
                             End If
                         End If
-                        exedb("INSERT into " & sxs2 & " VALUES (" & a1 & a2 & a3 & a4 & a5 & a6 & a7 & a8 & a9 & a10 & a11 & a12 & ")")
+                        exedb("INSERT into " & tbltujuan & " VALUES (" & a1 & a2 & a3 & a4 & a5 & a6 & a7 & a8 & a9 & a10 & a11 & a12 & ")")
                         i += 1
                     Loop
                     Button9.PerformClick()
@@ -644,9 +641,7 @@ Public Class FrmMasterData
     ''' Handling the event replaces the grid's own error dialog with this message.
     ''' </summary>
     Private Sub dg_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dg.DataError
-        again:
         MsgBox("Format Yang anda masukan salah!", MsgBoxStyle.Critical, "Notification")
-        On Error GoTo again
     End Sub
     Private Sub dg_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellEndEdit
         Label4.Text = "Mengganti Isi"
@@ -656,9 +651,8 @@ Public Class FrmMasterData
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        Dim bil As Boolean = True
         Select Case CheckBox1.Checked
-            Case bil
+            Case True
                 TextBox4.Enabled = True
             Case Else
                 TextBox4.Enabled = False
