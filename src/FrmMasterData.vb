@@ -336,12 +336,9 @@ Public Class FrmMasterData
     ''' </summary>
     Sub tambah_no(ByVal dpn As String, ByVal kd As String, ByVal tbl As String)
         ''' pengurutan auto number
-        cari("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) as jml_kode FROM " & tbl, Len(dpn) + 1)
-        dr.Read()
-        Dim nomor As String = dr("jml_kode")
+        Dim nomor As String = nomortertinggi(dpn, kd, tbl)
         Dim nol As String
         Dim i As Integer = 0
-        dr.Close()
         Do While i <= (dg.RowCount - 1)
             ' nomor is text. nomor + 1 adds numerically and stores the digits back as text, so Len
             ' gives the digit count.

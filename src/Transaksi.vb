@@ -9,7 +9,14 @@ Module Transaksi
     ''' padded to seven digits after the prefix.
     ''' </summary>
     Function nomorbaru(ByVal dpn As String, ByVal kd As String, ByVal tbl As String) As String
-        Return dpn & Format(ambilnilai("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) FROM " & tbl, Len(dpn) + 1) + 1, "0000000")
+        Return dpn & Format(nomortertinggi(dpn, kd, tbl) + 1, "0000000")
+    End Function
+
+    ''' <summary>
+    ''' The highest number after the prefix dpn among the codes in column kd of tbl, 0 when there are none.
+    ''' </summary>
+    Function nomortertinggi(ByVal dpn As String, ByVal kd As String, ByVal tbl As String) As Long
+        Return ambilnilai("SELECT IFNULL(MAX(CAST(SUBSTRING(" & kd & ", @p0) AS UNSIGNED)), 0) FROM " & tbl, Len(dpn) + 1)
     End Function
 
     ''' <summary>
